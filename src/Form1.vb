@@ -74,7 +74,7 @@ Public Class Form1
         ' The path is relative, so it is looked up in the current working directory.
         If Exists("doom3.exe") Then
 
-            Process.Start("doom3.exe ", wnmode)
+            Process.Start("doom3.exe", wnmode)
 
 
             ' Closing the main form exits the launcher; the game keeps running as its own process.
@@ -96,7 +96,7 @@ Public Class Form1
         ' Same check as startgame; the editor is started through the game executable.
         If Exists("doom3.exe") Then
 
-            Process.Start("doom3.exe ", "+set r_fullscreen 0+editor")
+            Process.Start("doom3.exe", "+set r_fullscreen 0+editor")
 
 
             Me.Close()

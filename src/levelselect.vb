@@ -63,7 +63,7 @@ End If
 If System.IO.File.Exists("doom3.exe") Then
 ' Each fragment starts with a space, so they join as separate options. An unset profilecheck is
 ' Nothing, which & treats as empty, so no fs_game is passed.
-Process.Start("doom3.exe ", profilecheck & fullwindow & " +devmap game\admin.map")
+Process.Start("doom3.exe", profilecheck & fullwindow & " +devmap game\admin.map")
 Me.Close()
 Else
 Dim myerror As New errorscreen

@@ -24,7 +24,7 @@ Public Class profiles
         If System.IO.File.Exists("doom3.exe") = True Then
             ' With the box checked this passes "+set fs_game profiles\player1 +set r_fullscreen
             ' 0".
-            Process.Start("doom3.exe ", "+set fs_game profiles\player1" & wnmode)
+            Process.Start("doom3.exe", "+set fs_game profiles\player1" & wnmode)
             ' Closes only after a launch; if the game is missing, the window stays open for
             ' another choice.
             Me.Close()
@@ -38,7 +38,7 @@ Public Class profiles
         If checkbox1.CheckState = CheckState.Checked Then wnmode = " +set r_fullscreen 0"
         If checkbox1.CheckState = CheckState.Unchecked Then wnmode = " +set r_fullscreen 1"
         If System.IO.File.Exists("doom3.exe") = True Then
-            Process.Start("doom3.exe ", "+set fs_game profiles\player2" & wnmode)
+            Process.Start("doom3.exe", "+set fs_game profiles\player2" & wnmode)
             Me.Close()
         Else
             Dim c As New errorscreen
@@ -50,7 +50,7 @@ Public Class profiles
         If checkbox1.CheckState = CheckState.Checked Then wnmode = " +set r_fullscreen 0"
         If checkbox1.CheckState = CheckState.Unchecked Then wnmode = " +set r_fullscreen 1"
         If System.IO.File.Exists("doom3.exe") = True Then
-            Process.Start("doom3.exe ", "+set fs_game profiles\player3" & wnmode)
+            Process.Start("doom3.exe", "+set fs_game profiles\player3" & wnmode)
             Me.Close()
         Else
             Dim c As New errorscreen
@@ -62,7 +62,7 @@ Public Class profiles
         If checkbox1.CheckState = CheckState.Checked Then wnmode = " +set r_fullscreen 0"
         If checkbox1.CheckState = CheckState.Unchecked Then wnmode = " +set r_fullscreen 1"
         If System.IO.File.Exists("doom3.exe") = True Then
-            Process.Start("doom3.exe ", "+set fs_game profiles\player4" & wnmode)
+            Process.Start("doom3.exe", "+set fs_game profiles\player4" & wnmode)
             Me.Close()
         Else
             Dim c As New errorscreen
