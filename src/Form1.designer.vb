@@ -17,6 +17,7 @@ Partial Class Form1
     Friend WithEvents pfselect As System.Windows.Forms.Button
     Friend WithEvents startgame As System.Windows.Forms.Button
     Friend WithEvents mapeditor As System.Windows.Forms.Button
+    Friend WithEvents lvlselect As System.Windows.Forms.Button
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
@@ -33,6 +34,7 @@ Partial Class Form1
         Me.pfselect = New System.Windows.Forms.Button
         Me.startgame = New System.Windows.Forms.Button
         Me.mapeditor = New System.Windows.Forms.Button
+        Me.lvlselect = New System.Windows.Forms.Button
         Me.checkbox1 = New System.Windows.Forms.CheckBox
         Me.SuspendLayout()
         '
@@ -94,6 +96,18 @@ Partial Class Form1
         Me.mapeditor.TabIndex = 19
         Me.mapeditor.Text = ". : Start Doom3 Map Editor : ."
         '
+        'lvlselect
+        '
+        Me.lvlselect.BackColor = System.Drawing.Color.Transparent
+        Me.lvlselect.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.lvlselect.Font = New System.Drawing.Font("Arial Narrow", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lvlselect.ForeColor = System.Drawing.Color.FromArgb(CType(CType(152, Byte), Integer), CType(CType(145, Byte), Integer), CType(CType(146, Byte), Integer))
+        Me.lvlselect.Location = New System.Drawing.Point(6, 14)
+        Me.lvlselect.Name = "lvlselect"
+        Me.lvlselect.Size = New System.Drawing.Size(184, 26)
+        Me.lvlselect.TabIndex = 16
+        Me.lvlselect.Text = "Level Select"
+        '
         'checkbox1
         '
         Me.checkbox1.BackColor = System.Drawing.Color.Transparent
@@ -113,6 +127,7 @@ Partial Class Form1
         Me.ClientSize = New System.Drawing.Size(400, 136)
         Me.Controls.Add(Me.checkbox1)
         Me.Controls.Add(Me.mapeditor)
+        Me.Controls.Add(Me.lvlselect)
         Me.Controls.Add(Me.startgame)
         Me.Controls.Add(Me.pfselect)
         Me.Controls.Add(Me.aboutlbl)

@@ -49,7 +49,7 @@ Public Class Form1
         nextform.ShowDialog()
     End Sub
 
-    Private Sub lvlselect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lvlselect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lvlselect.Click
         Dim nextform As New levelselect
         nextform.ShowDialog()
 

@@ -182,6 +182,7 @@ Partial Class levelselect
         Me.Button27.Name = "Button27"
         Me.Button27.Size = New System.Drawing.Size(144, 20)
         Me.Button27.TabIndex = 26
+        Me.Button27.Tag = "site3"
         Me.Button27.Text = "Site 3"
         '
         'Button26
@@ -194,6 +195,7 @@ Partial Class levelselect
         Me.Button26.Name = "Button26"
         Me.Button26.Size = New System.Drawing.Size(144, 20)
         Me.Button26.TabIndex = 25
+        Me.Button26.Tag = "recycling2"
         Me.Button26.Text = "Recycling Sector 2"
         '
         'Button25
@@ -206,6 +208,7 @@ Partial Class levelselect
         Me.Button25.Name = "Button25"
         Me.Button25.Size = New System.Drawing.Size(144, 20)
         Me.Button25.TabIndex = 24
+        Me.Button25.Tag = "recycling1"
         Me.Button25.Text = "Monorail Skybridge"
         '
         'Button24
@@ -218,6 +221,7 @@ Partial Class levelselect
         Me.Button24.Name = "Button24"
         Me.Button24.Size = New System.Drawing.Size(144, 20)
         Me.Button24.TabIndex = 23
+        Me.Button24.Tag = "monorail"
         Me.Button24.Text = "Monorail"
         '
         'Button23
@@ -230,6 +234,7 @@ Partial Class levelselect
         Me.Button23.Name = "Button23"
         Me.Button23.Size = New System.Drawing.Size(144, 20)
         Me.Button23.TabIndex = 22
+        Me.Button23.Tag = "mc_underground"
         Me.Button23.Text = "Mars City Underground"
         '
         'Button22
@@ -242,6 +247,7 @@ Partial Class levelselect
         Me.Button22.Name = "Button22"
         Me.Button22.Size = New System.Drawing.Size(144, 20)
         Me.Button22.TabIndex = 21
+        Me.Button22.Tag = "mars_city2"
         Me.Button22.Text = "Mars City 2"
         '
         'Button21
@@ -254,6 +260,7 @@ Partial Class levelselect
         Me.Button21.Name = "Button21"
         Me.Button21.Size = New System.Drawing.Size(144, 20)
         Me.Button21.TabIndex = 20
+        Me.Button21.Tag = "mars_city1"
         Me.Button21.Text = "Mars City 1"
         '
         'Button20
@@ -266,6 +273,7 @@ Partial Class levelselect
         Me.Button20.Name = "Button20"
         Me.Button20.Size = New System.Drawing.Size(144, 20)
         Me.Button20.TabIndex = 19
+        Me.Button20.Tag = "hellhole"
         Me.Button20.Text = "Primary Excavation"
         '
         'Button19
@@ -278,6 +286,7 @@ Partial Class levelselect
         Me.Button19.Name = "Button19"
         Me.Button19.Size = New System.Drawing.Size(144, 20)
         Me.Button19.TabIndex = 18
+        Me.Button19.Tag = "hell1"
         Me.Button19.Text = "Hell"
         '
         'Button18
@@ -290,6 +299,7 @@ Partial Class levelselect
         Me.Button18.Name = "Button18"
         Me.Button18.Size = New System.Drawing.Size(144, 20)
         Me.Button18.TabIndex = 17
+        Me.Button18.Tag = "enpro"
         Me.Button18.Text = "EnPro Plant"
         '
         'Button17
@@ -302,6 +312,7 @@ Partial Class levelselect
         Me.Button17.Name = "Button17"
         Me.Button17.Size = New System.Drawing.Size(144, 20)
         Me.Button17.TabIndex = 16
+        Me.Button17.Tag = "delta5"
         Me.Button17.Text = "Delta Complex"
         '
         'Button16
@@ -314,6 +325,7 @@ Partial Class levelselect
         Me.Button16.Name = "Button16"
         Me.Button16.Size = New System.Drawing.Size(144, 20)
         Me.Button16.TabIndex = 15
+        Me.Button16.Tag = "delta4"
         Me.Button16.Text = "Delta Labs Level 4"
         '
         'Button15
@@ -326,6 +338,7 @@ Partial Class levelselect
         Me.Button15.Name = "Button15"
         Me.Button15.Size = New System.Drawing.Size(144, 20)
         Me.Button15.TabIndex = 14
+        Me.Button15.Tag = "delta3"
         Me.Button15.Text = "Delta Labs Level 3"
         '
         'Button14
@@ -338,6 +351,7 @@ Partial Class levelselect
         Me.Button14.Name = "Button14"
         Me.Button14.Size = New System.Drawing.Size(144, 20)
         Me.Button14.TabIndex = 13
+        Me.Button14.Tag = "delta2b"
         Me.Button14.Text = "Delta Labs Level 2B"
         '
         'Button13
@@ -350,6 +364,7 @@ Partial Class levelselect
         Me.Button13.Name = "Button13"
         Me.Button13.Size = New System.Drawing.Size(144, 20)
         Me.Button13.TabIndex = 12
+        Me.Button13.Tag = "delta2a"
         Me.Button13.Text = "Delta Labs Level 2A"
         '
         'Button12
@@ -362,6 +377,7 @@ Partial Class levelselect
         Me.Button12.Name = "Button12"
         Me.Button12.Size = New System.Drawing.Size(144, 20)
         Me.Button12.TabIndex = 11
+        Me.Button12.Tag = "delta1"
         Me.Button12.Text = "Delta Labs Level 1"
         '
         'Button11
@@ -374,6 +390,7 @@ Partial Class levelselect
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(144, 20)
         Me.Button11.TabIndex = 10
+        Me.Button11.Tag = "cpu"
         Me.Button11.Text = "Central Processing"
         '
         'Button10
@@ -386,6 +403,7 @@ Partial Class levelselect
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(144, 20)
         Me.Button10.TabIndex = 9
+        Me.Button10.Tag = "cpuboss"
         Me.Button10.Text = "CPU Complex"
         '
         'Button9
@@ -398,6 +416,7 @@ Partial Class levelselect
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(144, 20)
         Me.Button9.TabIndex = 8
+        Me.Button9.Tag = "comm1"
         Me.Button9.Text = "Communications"
         '
         'Button8
@@ -410,6 +429,7 @@ Partial Class levelselect
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(144, 20)
         Me.Button8.TabIndex = 7
+        Me.Button8.Tag = "commoutside"
         Me.Button8.Text = "Communications Transfer"
         '
         'Button7
@@ -422,6 +442,7 @@ Partial Class levelselect
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(144, 20)
         Me.Button7.TabIndex = 6
+        Me.Button7.Tag = "caverns2"
         Me.Button7.Text = "Caverns Area 2"
         '
         'Button6
@@ -434,6 +455,7 @@ Partial Class levelselect
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(144, 20)
         Me.Button6.TabIndex = 5
+        Me.Button6.Tag = "caverns1"
         Me.Button6.Text = "Caverns Area 1"
         '
         'Button5
@@ -446,6 +468,7 @@ Partial Class levelselect
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(144, 20)
         Me.Button5.TabIndex = 4
+        Me.Button5.Tag = "alphalabs4"
         Me.Button5.Text = " Alpha Labs Sector 4"
         '
         'Button4
@@ -458,6 +481,7 @@ Partial Class levelselect
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(144, 20)
         Me.Button4.TabIndex = 3
+        Me.Button4.Tag = "alphalabs3"
         Me.Button4.Text = " Alpha Labs Sector 3"
         '
         'Button3
@@ -470,6 +494,7 @@ Partial Class levelselect
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(144, 20)
         Me.Button3.TabIndex = 2
+        Me.Button3.Tag = "alphalabs2"
         Me.Button3.Text = " Alpha Labs Sector 2"
         '
         'Button2
@@ -482,6 +507,7 @@ Partial Class levelselect
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(144, 20)
         Me.Button2.TabIndex = 1
+        Me.Button2.Tag = "alphalabs1"
         Me.Button2.Text = " Alpha Labs Sector 1"
         '
         'Button1
@@ -494,6 +520,7 @@ Partial Class levelselect
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(144, 20)
         Me.Button1.TabIndex = 0
+        Me.Button1.Tag = "admin"
         Me.Button1.Text = " Administration"
         '
         'levelselect

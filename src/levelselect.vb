@@ -51,7 +51,9 @@ End If
 
 End Sub
 
-Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, Button7.Click, Button8.Click, Button9.Click, _
+Button10.Click, Button11.Click, Button12.Click, Button13.Click, Button14.Click, Button15.Click, Button16.Click, Button17.Click, Button18.Click, _
+Button19.Click, Button20.Click, Button21.Click, Button22.Click, Button23.Click, Button24.Click, Button25.Click, Button26.Click, Button27.Click
 
 
 ' CheckedChanged only fires once the box is toggled, so an untouched box leaves this Nothing;
@@ -63,7 +65,8 @@ End If
 If System.IO.File.Exists("doom3.exe") Then
 ' Each fragment starts with a space, so they join as separate options. An unset profilecheck is
 ' Nothing, which & treats as empty, so no fs_game is passed.
-Process.Start("doom3.exe", profilecheck & fullwindow & " +devmap game\admin.map")
+' Each level button's Tag names the map it starts.
+Process.Start("doom3.exe", profilecheck & fullwindow & " +devmap game\" & sender.Tag & ".map")
 Me.Close()
 Else
 Dim myerror As New errorscreen
