@@ -8,13 +8,21 @@ Friend Class Launcher
     Implements IDisposable
 
     Private Shared ReadOnly onClick As MethodInfo = GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic)
-    Private ReadOnly ui As New Thread(AddressOf Form1.Main)
+    Private ReadOnly ui As Thread
+    Private failure As Exception
     Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
 
     Public Sub New(Optional ByVal withGame As Boolean = True)
         Directory.CreateDirectory(folder)
         If withGame Then File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "doom3.exe"), Path.Combine(folder, "doom3.exe"))
         Environment.CurrentDirectory = folder
+        ui = New Thread(Sub()
+                            Try
+                                Form1.Main()
+                            Catch ex As Exception
+                                failure = ex
+                            End Try
+                        End Sub)
         ui.SetApartmentState(ApartmentState.STA)
         ui.Start()
         Window(Of Form1)()
@@ -26,7 +34,7 @@ Friend Class Launcher
         Assert.True(Until(Function()
                               found = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
                               Return found IsNot Nothing
-                          End Function), GetType(T).Name & " did not open")
+                          End Function), GetType(T).Name & " did not open; the launcher failed with: " & failure?.ToString())
         Return found
     End Function
 
