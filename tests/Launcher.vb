@@ -7,6 +7,7 @@ Imports System.Reflection
 Friend Class Launcher
     Implements IDisposable
 
+    Private Shared ReadOnly forms As FormCollection = Application.OpenForms
     Private Shared ReadOnly onClick As MethodInfo = GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic)
     Private ReadOnly ui As Thread
     Private failure As Exception
@@ -32,7 +33,7 @@ Friend Class Launcher
     Public Function Window(Of T As Form)() As T
         Dim found As T = Nothing
         Assert.True(Until(Function()
-                              found = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                              found = forms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
                               Return found IsNot Nothing
                           End Function), GetType(T).Name & " did not open; the launcher failed with: " & failure?.ToString())
         Return found
@@ -40,7 +41,7 @@ Friend Class Launcher
 
     ''' <summary>Whether every window of type T has closed.</summary>
     Public Function IsClosed(Of T As Form)() As Boolean
-        Return Until(Function() Not Application.OpenForms.OfType(Of T)().Any(Function(f) f.Visible))
+        Return Until(Function() Not forms.OfType(Of T)().Any(Function(f) f.Visible))
     End Function
 
     ''' <summary>Clicks the named control of the open window of type T, as a mouse click does.</summary>
@@ -81,7 +82,6 @@ Friend Class Launcher
     Public Sub Dispose() Implements IDisposable.Dispose
         ' Closes the topmost window until none is left, as a modal dialog must close before its owner.
         Until(Function()
-                  Dim forms = Application.OpenForms
                   If forms.Count > 0 Then forms(forms.Count - 1).BeginInvoke(New MethodInvoker(AddressOf forms(forms.Count - 1).Close))
                   Return ui.Join(500)
               End Function)
