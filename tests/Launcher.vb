@@ -82,7 +82,10 @@ Friend Class Launcher
     Public Sub Dispose() Implements IDisposable.Dispose
         ' Closes the topmost window until none is left, as a modal dialog must close before its owner.
         Until(Function()
-                  If forms.Count > 0 Then forms(forms.Count - 1).BeginInvoke(New MethodInvoker(AddressOf forms(forms.Count - 1).Close))
+                  If forms.Count > 0 Then
+                      Dim top As Form = forms(forms.Count - 1)
+                      top.BeginInvoke(New MethodInvoker(AddressOf top.Close))
+                  End If
                   Return ui.Join(500)
               End Function)
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
