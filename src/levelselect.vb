@@ -10,35 +10,35 @@ Dim fullwindow As String
 Private Sub checkwindow_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkwindow.CheckedChanged
 If checkwindow.CheckState = CheckState.Checked Then
 ' Checked means windowed, so r_fullscreen is 0.
-fullwindow = " " & "+" & "set" & " " & "r_fullscreen" & " " & "0"
+fullwindow = " +set r_fullscreen 0"
 End If
 If checkwindow.CheckState = CheckState.Unchecked Then
-fullwindow = " " & "+" & "set" & " " & "r_fullscreen" & " " & "1"
+fullwindow = " +set r_fullscreen 1"
 End If
 End Sub
 
 Private Sub profile1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles profile1.CheckedChanged
 If profile1.Checked Then
-profilecheck = " " & "+" & "set" & " " & "fs_game" & " " & "profiles\player1"
+profilecheck = " +set fs_game profiles\player1"
 End If
 End Sub
 
 Private Sub profile2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles profile2.CheckedChanged
 If profile2.Checked Then
-profilecheck = " " & "+" & "set" & " " & "fs_game" & " " & "profiles\player2"
+profilecheck = " +set fs_game profiles\player2"
 End If
 End Sub
 
 Private Sub profile3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles profile3.CheckedChanged
 If profile3.Checked Then
-profilecheck = " " & "+" & "set" & " " & "fs_game" & " " & "profiles\player3"
+profilecheck = " +set fs_game profiles\player3"
 End If
 End Sub
 
 
 Private Sub profile4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles profile4.CheckedChanged
 If profile4.Checked Then
-profilecheck = " " & "+" & "set" & " " & "fs_game" & " " & "profiles\player4"
+profilecheck = " +set fs_game profiles\player4"
 End If
 End Sub
 
