@@ -21,7 +21,7 @@ Public Class profiles
         If checkbox1.CheckState = CheckState.Unchecked Then wnmode = " +set r_fullscreen 1"
         ' The relative path is resolved against the current working directory, so the launcher
         ' must run from the game folder.
-        If System.IO.File.Exists("doom3.exe") = True Then
+        If System.IO.File.Exists("doom3.exe") Then
             ' With the box checked this passes "+set fs_game profiles\player1 +set r_fullscreen
             ' 0".
             Process.Start("doom3.exe", "+set fs_game profiles\player1" & wnmode)
@@ -37,7 +37,7 @@ Public Class profiles
     Private Sub pf2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pf2.Click
         If checkbox1.CheckState = CheckState.Checked Then wnmode = " +set r_fullscreen 0"
         If checkbox1.CheckState = CheckState.Unchecked Then wnmode = " +set r_fullscreen 1"
-        If System.IO.File.Exists("doom3.exe") = True Then
+        If System.IO.File.Exists("doom3.exe") Then
             Process.Start("doom3.exe", "+set fs_game profiles\player2" & wnmode)
             Me.Close()
         Else
@@ -49,7 +49,7 @@ Public Class profiles
     Private Sub pf3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pf3.Click
         If checkbox1.CheckState = CheckState.Checked Then wnmode = " +set r_fullscreen 0"
         If checkbox1.CheckState = CheckState.Unchecked Then wnmode = " +set r_fullscreen 1"
-        If System.IO.File.Exists("doom3.exe") = True Then
+        If System.IO.File.Exists("doom3.exe") Then
             Process.Start("doom3.exe", "+set fs_game profiles\player3" & wnmode)
             Me.Close()
         Else
@@ -61,7 +61,7 @@ Public Class profiles
     Private Sub pf4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pf4.Click
         If checkbox1.CheckState = CheckState.Checked Then wnmode = " +set r_fullscreen 0"
         If checkbox1.CheckState = CheckState.Unchecked Then wnmode = " +set r_fullscreen 1"
-        If System.IO.File.Exists("doom3.exe") = True Then
+        If System.IO.File.Exists("doom3.exe") Then
             Process.Start("doom3.exe", "+set fs_game profiles\player4" & wnmode)
             Me.Close()
         Else
