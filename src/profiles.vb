@@ -29,8 +29,8 @@ Public Class profiles
             ' another choice.
             Me.Close()
         Else
-            Dim c As New errorscreen
-            Beep() : c.ShowDialog()
+            Dim nextform As New errorscreen
+            Beep() : nextform.ShowDialog()
         End If
     End Sub
 
@@ -41,8 +41,8 @@ Public Class profiles
             Process.Start("doom3.exe", "+set fs_game profiles\player2" & wnmode)
             Me.Close()
         Else
-            Dim c As New errorscreen
-            Beep() : c.ShowDialog()
+            Dim nextform As New errorscreen
+            Beep() : nextform.ShowDialog()
         End If
     End Sub
 
@@ -53,8 +53,8 @@ Public Class profiles
             Process.Start("doom3.exe", "+set fs_game profiles\player3" & wnmode)
             Me.Close()
         Else
-            Dim c As New errorscreen
-            Beep() : c.ShowDialog()
+            Dim nextform As New errorscreen
+            Beep() : nextform.ShowDialog()
         End If
     End Sub
 
@@ -65,8 +65,8 @@ Public Class profiles
             Process.Start("doom3.exe", "+set fs_game profiles\player4" & wnmode)
             Me.Close()
         Else
-            Dim c As New errorscreen
-            Beep() : c.ShowDialog()
+            Dim nextform As New errorscreen
+            Beep() : nextform.ShowDialog()
         End If
     End Sub
 
@@ -75,7 +75,7 @@ Public Class profiles
     End Sub
 
     Private Sub aboutlbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles aboutlbl.Click
-        Dim t As New about : t.ShowDialog()
+        Dim nextform As New about : nextform.ShowDialog()
     End Sub
 
     Private Sub checkbox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkbox1.CheckedChanged
